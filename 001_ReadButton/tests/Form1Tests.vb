@@ -1,28 +1,8 @@
-<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
-
 ''' <summary>
-''' Drives the program's Form1 as a user does, on the board stand-in over a temporary folder.
+''' The jobs of Read_Button's Form1, through the board stand-in.
 ''' </summary>
 Public Class Form1Tests
-    Implements IDisposable
-
-    Private ReadOnly board As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
-    Private ReadOnly form As New Read_Button.Form1()
-
-    Public Sub New()
-        Directory.CreateDirectory(board)
-        Environment.SetEnvironmentVariable("EDU05_BOARD", board)
-        form.Show()
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        form.Dispose()
-        Directory.Delete(board, True)
-    End Sub
-
-    Private Sub Click(ByVal name As String)
-        CType(form.Controls(name), Button).PerformClick()
-    End Sub
+    Inherits BoardFormTest(Of Read_Button.Form1)
 
     Private Function Switches() As String()
         Return Enumerable.Range(3, 8).Select(Function(n) form.Controls("Label" & n).Text).ToArray()
@@ -42,7 +22,7 @@ Public Class Form1Tests
         File.WriteAllText(Path.Combine(board, "switches"), "5")
         Click("Button1")
         Assert.Equal("EDU05 connected.", form.Controls("Label1").Text)
-        Assert.Equal("1", File.ReadAllText(Path.Combine(board, "mode")).Trim())
+        Assert.Equal("1", BoardFile("mode"))
         WaitForSW8("SW8 = Released")
         Assert.Equal({"SW1 = Pressed", "SW2 = Released", "SW3 = Pressed", "SW4 = Released",
                       "SW5 = Released", "SW6 = Released", "SW7 = Released", "SW8 = Released"}, Switches())

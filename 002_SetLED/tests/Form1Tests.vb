@@ -1,32 +1,8 @@
-<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
-
 ''' <summary>
-''' Drives the program's Form1 as a user does, on the board stand-in over a temporary folder.
+''' The jobs of Set_LED's Form1, through the board stand-in.
 ''' </summary>
 Public Class Form1Tests
-    Implements IDisposable
-
-    Private ReadOnly board As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
-    Private ReadOnly form As New Set_LED.Form1()
-
-    Public Sub New()
-        Directory.CreateDirectory(board)
-        Environment.SetEnvironmentVariable("EDU05_BOARD", board)
-        form.Show()
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        form.Dispose()
-        Directory.Delete(board, True)
-    End Sub
-
-    Private Sub Click(ByVal name As String)
-        CType(form.Controls(name), Button).PerformClick()
-    End Sub
-
-    Private Function BoardFile(ByVal name As String) As String
-        Return File.ReadAllText(Path.Combine(board, name)).Trim()
-    End Function
+    Inherits BoardFormTest(Of Set_LED.Form1)
 
     <Fact>
     Public Sub OpenConnectsAndSetsTheOutputMode()
