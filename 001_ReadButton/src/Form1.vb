@@ -29,6 +29,7 @@ Public Class Form1
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
 
+        Timer1.Enabled = False
         CloseDevice()
         Label1.Text = "EDU05 disconnected."
     End Sub

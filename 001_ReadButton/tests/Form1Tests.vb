@@ -44,9 +44,14 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub CloseDisconnects()
+    Public Sub CloseDisconnectsAndStopsPolling()
+        File.WriteAllText(Path.Combine(board, "switches"), "5")
         Click("Button1")
+        WaitForSW8("SW8 = Released")
         Click("Button2")
         Assert.Equal("EDU05 disconnected.", form.Controls("Label1").Text)
+        ' SW8 is never pressed: two seconds pass, and the labels keep the last read.
+        WaitForSW8("SW8 = Pressed")
+        Assert.Equal("SW1 = Pressed", form.Controls("Label3").Text)
     End Sub
 End Class
