@@ -1,5 +1,3 @@
-Imports System.Runtime.InteropServices
-
 Public Class Form1
 
     ' Declare all methods in the edu05d.dll
